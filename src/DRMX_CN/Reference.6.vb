@@ -307,7 +307,9 @@ Namespace DRMX_CN
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Runtime.Serialization.DataContractAttribute(Name:="ListUsersResponseBody", [Namespace]:="http://tempuri.org/ASPNET.StarterKit.Commerce/CalvefenLicenseServ"& _ 
-        "ice")>  _
+        "ice"),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(DRM_X_5_AutomaticEncryptionTool.DRMX_CN.ArrayOfAnyType)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(DRM_X_5_AutomaticEncryptionTool.DRMX_CN.UserDetails))>  _
     Public Class ListUsersResponseBody
         
         ''' <summary>
@@ -416,7 +418,8 @@ Namespace DRMX_CN
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Runtime.Serialization.DataContractAttribute(Name:="ListReportsResponseBody", [Namespace]:="http://tempuri.org/ASPNET.StarterKit.Commerce/CalvefenLicenseServ"& _ 
-        "ice")>  _
+        "ice"),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(DRM_X_5_AutomaticEncryptionTool.DRMX_CN.ArrayOfAnyType))>  _
     Public Class ListReportsResponseBody
         
         ''' <summary>

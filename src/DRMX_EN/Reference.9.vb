@@ -104,7 +104,9 @@ Namespace DRMX_EN
 
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/ASPNET.StarterKit.Commerce/CalvefenLicenseService")>  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/ASPNET.StarterKit.Commerce/CalvefenLicenseService"),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(DRM_X_5_AutomaticEncryptionTool.DRMX_EN.ArrayOfAnyType)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(DRM_X_5_AutomaticEncryptionTool.DRMX_EN.UserDetails))>  _
     Public Class ListUsersResponseBody
 
         ''' <summary>
@@ -196,7 +198,8 @@ Namespace DRMX_EN
 
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/ASPNET.StarterKit.Commerce/CalvefenLicenseService")>  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/ASPNET.StarterKit.Commerce/CalvefenLicenseService"),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(DRM_X_5_AutomaticEncryptionTool.DRMX_EN.ArrayOfAnyType))>  _
     Public Class ListReportsResponseBody
 
         ''' <summary>
