@@ -197,7 +197,8 @@ Public Class LicenseStore
                 user.Details.Money += f.Dec("Money")
                 Return user.Details.Money.ToString(CultureInfo.InvariantCulture)
             Case "ListUsers"
-                Return Listed(Page(AdminUsers(admin).Select(Function(u) u.Details).Where(Function(d) f.Int("GroupID") = 0 OrElse d.GroupID = f.Int("GroupID")), f))
+                Dim group = f.Int("GroupID")
+                Return Listed(Page(AdminUsers(admin).Select(Function(u) u.Details).Where(Function(d) group = 0 OrElse d.GroupID = group), f))
             Case "DeleteUser"
                 users.Remove(UserOf(admin, f("UserLoginName")))
                 Return "OK"
@@ -224,7 +225,7 @@ Public Class LicenseStore
                 SetGroup(GroupOf(admin, f.Int("GroupID")), f)
                 Return "OK"
             Case "GetUserGroupDetails"
-                Return groups.FirstOrDefault(Function(g) g.AdminID = admin.Number AndAlso g.GroupID = f.Int("GroupID"))
+                Return FindGroup(admin, f.Int("GroupID"))
             Case "ListUserGroups"
                 Return Listed(groups.Where(Function(g) g.AdminID = admin.Number))
             Case "DeleteUserGroup"
@@ -284,7 +285,7 @@ Public Class LicenseStore
                 StoreRight(RightOf(admin, f.Int("RightsID")), f)
                 Return "OK"
             Case "GetRights"
-                Dim r = rights.FirstOrDefault(Function(x) x.AdminID = admin.Number AndAlso x.ID = f.Int("RightsID"))
+                Dim r = FindRight(admin, f.Int("RightsID"))
                 Return If(r Is Nothing, Nothing, Details(r))
             Case "GetRightsReturnString"
                 Dim d = Details(RightOf(admin, f.Int("RightsID")))
@@ -292,9 +293,7 @@ Public Class LicenseStore
                     Where(Function(p) p.IsDefined(GetType(DataMemberAttribute), False)).
                     Select(Function(p) p.Name & "=" & Convert.ToString(p.GetValue(d), CultureInfo.InvariantCulture)))
             Case "ListRights"
-                Dim list As New ArrayOfAnyType()
-                list.AddRange(RightsOfProfile(admin, f.Int("LicenseProfileID")).Select(Function(r) Details(r)))
-                Return list
+                Return Listed(RightsOfProfile(admin, f.Int("LicenseProfileID")).Select(Function(r) Details(r)))
             Case "ListRightsAsString"
                 Return Lines(RightsOfProfile(admin, f.Int("LicenseProfileID")).Select(Function(r) r.ID & "," & Details(r).RightsDescription))
             Case "AddRightToLicenseProfile"
@@ -338,16 +337,16 @@ Public Class LicenseStore
 
             Case "ListBindingForUserAndSeedID"
                 Dim seed = ProfileOf(admin, f.Int("ProfileID")).Details.YourSeedID
-                Return Lines(BindingsOf(admin, f("UserLoginName")).Where(Function(b) b.SeedID = seed).
+                Return Lines(bindings.Where(Function(b) IsBindingOf(b, admin, f("UserLoginName")) AndAlso b.SeedID = seed).
                     Select(Function(b) b.InfoID & "," & b.ClientInfo & "," & b.Mac & "," & b.Time.ToString("s", CultureInfo.InvariantCulture)))
             Case "DeleteUserBind"
                 Dim seed = ProfileOf(admin, f.Int("ProfileID")).Details.YourSeedID
                 UserOf(admin, f("UserLoginName"))
-                bindings.RemoveAll(Function(b) BindingsOf(admin, f("UserLoginName")).Contains(b) AndAlso b.SeedID = seed)
+                bindings.RemoveAll(Function(b) IsBindingOf(b, admin, f("UserLoginName")) AndAlso b.SeedID = seed)
                 Return "OK"
             Case "DeleteUserAllBind"
                 UserOf(admin, f("UserLoginName"))
-                bindings.RemoveAll(Function(b) BindingsOf(admin, f("UserLoginName")).Contains(b))
+                bindings.RemoveAll(Function(b) IsBindingOf(b, admin, f("UserLoginName")))
                 Return "OK"
             Case "DeleteClientInfoByInfoID"
                 If bindings.RemoveAll(Function(b) b.AdminID = admin.Number AndAlso CStr(b.InfoID) = f("InfoID")) = 0 Then
@@ -358,9 +357,11 @@ Public Class LicenseStore
             Case "GetReportDetails"
                 Return Report(admin)
             Case "ListReports"
+                Dim group = f.Int("GroupID")
+                Dim first = ParseDate(f("BeginDate"), Date.MinValue)
+                Dim past = ParseDate(f("EndDate"), Date.MaxValue.AddDays(-1)).AddDays(1)
                 Dim found = requests.Where(Function(q) q.AdminID = admin.Number AndAlso
-                    (f.Int("GroupID") = 0 OrElse q.GroupID = CStr(f.Int("GroupID"))) AndAlso
-                    q.Time >= ParseDate(f("BeginDate"), Date.MinValue) AndAlso q.Time < ParseDate(f("EndDate"), Date.MaxValue.AddDays(-1)).AddDays(1))
+                    (group = 0 OrElse q.GroupID = CStr(group)) AndAlso q.Time >= first AndAlso q.Time < past)
                 Return Listed(Page(found, f).Select(Function(q) String.Join(",", q.Time.ToString("s", CultureInfo.InvariantCulture),
                     q.UserLoginName, q.ProfileID, q.RightsID, q.GroupID, q.IP, q.Platform, q.ClientInfo, q.Mac)))
         End Select
@@ -376,15 +377,15 @@ Public Class LicenseStore
     End Function
 
     Private Function UserOf(admin As Admin, name As String) As User
-        Dim found = FindUser(admin, name)
-        If found Is Nothing Then Throw New Refusal("no such user " & name)
-        Return found
+        Return Required(FindUser(admin, name), "no such user " & name)
+    End Function
+
+    Private Function FindGroup(admin As Admin, id As Integer) As GroupDetails
+        Return groups.FirstOrDefault(Function(g) g.AdminID = admin.Number AndAlso g.GroupID = id)
     End Function
 
     Private Function GroupOf(admin As Admin, id As Integer) As GroupDetails
-        Dim found = groups.FirstOrDefault(Function(g) g.AdminID = admin.Number AndAlso g.GroupID = id)
-        If found Is Nothing Then Throw New Refusal("no such user group " & id)
-        Return found
+        Return Required(FindGroup(admin, id), "no such user group " & id)
     End Function
 
     Private Function FindProfile(admin As Admin, id As Integer) As Profile
@@ -392,18 +393,24 @@ Public Class LicenseStore
     End Function
 
     Private Function ProfileOf(admin As Admin, id As Integer) As Profile
-        Dim found = FindProfile(admin, id)
-        If found Is Nothing Then Throw New Refusal("no such licence profile " & id)
-        Return found
+        Return Required(FindProfile(admin, id), "no such licence profile " & id)
     End Function
 
     Private Function ProfilesOfGroup(admin As Admin, groupID As Integer) As IEnumerable(Of Profile)
         Return profiles.Where(Function(p) p.AdminID = admin.Number AndAlso (groupID = 0 OrElse p.Groups.Contains(groupID)))
     End Function
 
+    Private Function FindRight(admin As Admin, id As Integer) As Right
+        Return rights.FirstOrDefault(Function(r) r.AdminID = admin.Number AndAlso r.ID = id)
+    End Function
+
     Private Function RightOf(admin As Admin, id As Integer) As Right
-        Dim found = rights.FirstOrDefault(Function(r) r.AdminID = admin.Number AndAlso r.ID = id)
-        If found Is Nothing Then Throw New Refusal("no such right " & id)
+        Return Required(FindRight(admin, id), "no such right " & id)
+    End Function
+
+    ' The record found, or the refusal that says it is missing.
+    Private Shared Function Required(Of T As Class)(found As T, missing As String) As T
+        If found Is Nothing Then Throw New Refusal(missing)
         Return found
     End Function
 
@@ -411,8 +418,8 @@ Public Class LicenseStore
         Return rights.Where(Function(r) r.AdminID = admin.Number AndAlso r.Profiles.Contains(profileID))
     End Function
 
-    Private Function BindingsOf(admin As Admin, userName As String) As List(Of Binding)
-        Return bindings.Where(Function(b) b.AdminID = admin.Number AndAlso b.UserLoginName = userName).ToList()
+    Private Shared Function IsBindingOf(b As Binding, admin As Admin, userName As String) As Boolean
+        Return b.AdminID = admin.Number AndAlso b.UserLoginName = userName
     End Function
 
     Private Shared Function IsFlag(text As String) As Boolean
