@@ -9,7 +9,10 @@ Public Module ProcessExtensions
         ' Exited fires only once this is set.
         process.EnableRaisingEvents = True
         ' A default token equals Nothing, so cancellation is hooked only for a real token.
-        If cancellationToken <> Nothing Then cancellationToken.Register(Sub() tcs.TrySetCanceled())
+        If cancellationToken <> Nothing Then
+            Dim registration = cancellationToken.Register(Sub() tcs.TrySetCanceled())
+            tcs.Task.ContinueWith(Sub(t) registration.Dispose())
+        End If
 
         Return tcs.Task
     End Function
