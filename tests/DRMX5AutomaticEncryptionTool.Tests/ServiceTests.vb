@@ -1,4 +1,4 @@
-' One test a service job, through each client against the licence web service stand-in.
+' Tests of the service operations, through each client against the licence web service stand-in.
 Public Class ServiceTests
 
     <Theory, InlineData("CN"), InlineData("EN")>
